@@ -1,0 +1,2 @@
+Public Class cCommon
+End Class
