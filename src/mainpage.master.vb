@@ -24,6 +24,10 @@ Partial Public Class MainPage
             ' parts, minus 3 gives 1.
             intPath = strPath.Split("/"c).Length - intStart
 
+            For iIndex = 1 To intPath
+                strTopPage = "../" & strTopPage
+                strFooterPage = "../" & strFooterPage
+            Next
             iBottom.Attributes("src") = strFooterPage
             iTop.Attributes("src") = strTopPage
         End If
