@@ -8,5 +8,5 @@ nginx -p "$PWD" -c nginx.conf &
 n=$!
 trap 'kill $f $n' EXIT
 until (exec 3<>/dev/tcp/127.0.0.1/9000) 2>/dev/null; do sleep 1; done
-[ "$1" = test ] || wait
+[ "$1" = test ] || { wait; exit; }
 dotnet test tests
